@@ -51,10 +51,14 @@ Public Class FanClubTests
         Return form
     End Function
 
-    ' PictureBox has no PerformClick: raise its Click as the mouse does.
-    Private Sub ClickPicture(ByVal form As FanClub)
+    ' Opens the file, enters the current count and clicks the picture beside it. PictureBox has
+    ' no PerformClick: its Click is raised as the mouse does.
+    Private Function Found(ByVal path As String, ByVal count As String) As FanClub
+        Dim form As FanClub = OpenedForm(path)
+        form.TextBoxAktuelleMembers.Text = count
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.PictureBox1, {EventArgs.Empty})
-    End Sub
+        Return form
+    End Function
 
     <Fact>
     Public Sub StartLeavesSavingAndEditingOff()
@@ -66,7 +70,15 @@ Public Class FanClubTests
     End Sub
 
     <Fact>
-    Public Sub OpenReadsEntriesAndRankPosition()
+    Public Sub OpenReadsEntriesAndRankPositionUnlessCancelled()
+        Using form As New FanClub
+            form.Show()
+            Answer(Sub(dialog) Press(dialog, "Cancel"))
+            form.OpenMLToolStripMenuItem.PerformClick()
+            Assert.Equal(0, form.ListBox1.Items.Count)
+            Assert.False(form.SaveMLToolStripMenuItem.Enabled)
+            Assert.True(form.OpenMLToolStripMenuItem.Enabled)
+        End Using
         Using form As FanClub = OpenedForm(WriteSaveFile())
             Assert.Equal(501, form.ListBox1.Items.Count)
             Assert.Equal(1234, form.ListBox1.Items(0))
@@ -81,35 +93,15 @@ Public Class FanClubTests
     End Sub
 
     <Fact>
-    Public Sub OpenCancelledChangesNothing()
-        Using form As New FanClub
-            form.Show()
-            Answer(Sub(dialog) Press(dialog, "Cancel"))
-            form.OpenMLToolStripMenuItem.PerformClick()
-            Assert.Equal(0, form.ListBox1.Items.Count)
-            Assert.False(form.SaveMLToolStripMenuItem.Enabled)
-            Assert.True(form.OpenMLToolStripMenuItem.Enabled)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub FindSelectsEveryEntryWithTheCurrentCount()
-        Using form As FanClub = OpenedForm(WriteSaveFile())
-            form.TextBoxAktuelleMembers.Text = "1234"
-            ClickPicture(form)
+        Using form As FanClub = Found(WriteSaveFile(), "1234")
             Assert.Equal({0, 7, 300, 500}, form.ListBox1.SelectedIndices.Cast(Of Integer)())
             Assert.Equal("1234", form.TextBoxNEWMembers.Text)
             Assert.True(form.TextBoxNEWMembers.Enabled)
             Assert.Equal(Drawing.Color.Orange, form.TextBoxNEWMembers.BackColor)
             Assert.False(form.TextBoxAktuelleMembers.Enabled)
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub FindOfACountInNoEntrySelectsNothing()
-        Using form As FanClub = OpenedForm(WriteSaveFile())
-            form.TextBoxAktuelleMembers.Text = "4321"
-            ClickPicture(form)
+        Using form As FanClub = Found(WriteSaveFile(), "4321")
             Assert.Empty(form.ListBox1.SelectedIndices)
             Assert.Equal("", form.TextBoxNEWMembers.Text)
         End Using
@@ -119,9 +111,7 @@ Public Class FanClubTests
     Public Sub SaveWritesNewCountAndChecksum()
         Dim path As String = WriteSaveFile()
         Dim before As Byte() = IO.File.ReadAllBytes(path)
-        Using form As FanClub = OpenedForm(path)
-            form.TextBoxAktuelleMembers.Text = "1234"
-            ClickPicture(form)
+        Using form As FanClub = Found(path, "1234")
             form.TextBoxNEWMembers.Text = "99999"
             Answer(Sub(box) Press(box, "OK"))
             form.SaveMLToolStripMenuItem.PerformClick()
