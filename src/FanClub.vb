@@ -61,32 +61,32 @@ Public Class FanClub
             Dim dateiname As String = dialog.FileName
 
             Me.TextBoxPfad.Text = dateiname
-            Dim reader As New IO.BinaryReader(dialog.OpenFile, System.Text.Encoding.Default)
+            Using reader As New IO.BinaryReader(dialog.OpenFile, System.Text.Encoding.Default)
 
-            reader.BaseStream.Position = 20
+                reader.BaseStream.Position = 20
 
-            TextBoxOffset14.Text = (reader.ReadByte)
-            reader.BaseStream.Position = 21
-            TextBoxOffset15.Text = (reader.ReadByte)
-            reader.BaseStream.Position = 22
-            TextBoxOffset16.Text = (reader.ReadByte)
+                TextBoxOffset14.Text = (reader.ReadByte)
+                reader.BaseStream.Position = 21
+                TextBoxOffset15.Text = (reader.ReadByte)
+                reader.BaseStream.Position = 22
+                TextBoxOffset16.Text = (reader.ReadByte)
 
-            ' Bytes 20-22 as a little-endian 24-bit value plus 1422, e.g. 16, 2, 0 gives 16 + 512
-            ' + 1422 = 1950.
-            TextBoxOffsetRangPOS.Text = (CDbl(TextBoxOffset14.Text) + 256 * CDbl(TextBoxOffset15.Text) + 65536 * CDbl(TextBoxOffset16.Text) + 1422)
+                ' Bytes 20-22 as a little-endian 24-bit value plus 1422, e.g. 16, 2, 0 gives 16 + 512
+                ' + 1422 = 1950.
+                TextBoxOffsetRangPOS.Text = (CDbl(TextBoxOffset14.Text) + 256 * CDbl(TextBoxOffset15.Text) + 65536 * CDbl(TextBoxOffset16.Text) + 1422)
 
-            Dim counter As Integer = 0
+                Dim counter As Integer = 0
 
-            Do
+                Do
 
-                ' Reads 501 Int32 values, 4 bytes apart. Entry 2 is at 1984764.
-                reader.BaseStream.Position = 1984756 + (counter * 4)
-                ListBox1.Items.Add(reader.ReadInt32)
+                    ' Reads 501 Int32 values, 4 bytes apart. Entry 2 is at 1984764.
+                    reader.BaseStream.Position = 1984756 + (counter * 4)
+                    ListBox1.Items.Add(reader.ReadInt32)
 
-                counter += 1
-            Loop Until counter > 500
+                    counter += 1
+                Loop Until counter > 500
 
-            reader.Close()
+            End Using
 
             SaveMLToolStripMenuItem.Enabled = True
             OpenMLToolStripMenuItem.Enabled = False
@@ -102,44 +102,44 @@ Public Class FanClub
 
         Dim x As String = TextBoxPfad.Text
 
-        Dim schreiber As New IO.BinaryWriter(IO.File.Open(TextBoxPfad.Text, IO.FileMode.Open))
+        Using schreiber As New IO.BinaryWriter(IO.File.Open(TextBoxPfad.Text, IO.FileMode.Open))
 
-        For i As Integer = 0 To ListBox1.Items.Count - 1 Step 1
+            For i As Integer = 0 To ListBox1.Items.Count - 1 Step 1
 
-            ' Every entry equal to the current count is replaced in place, so list index still
-            ' matches file slot.
-            If ListBox1.Items(i).ToString = TextBoxAktuelleMembers.Text Then
+                ' Every entry equal to the current count is replaced in place, so list index still
+                ' matches file slot.
+                If ListBox1.Items(i).ToString = TextBoxAktuelleMembers.Text Then
 
-                ListBox1.SetSelected(i, True)
+                    ListBox1.SetSelected(i, True)
 
-                ListBox1.Items.RemoveAt(i)
-                ListBox1.Items.Insert(i, TextBoxNEWMembers.Text)
+                    ListBox1.Items.RemoveAt(i)
+                    ListBox1.Items.Insert(i, TextBoxNEWMembers.Text)
 
-            End If
-        Next
-
-        ' With single selection, each SetSelected replaces the previous one, so ListBox1.Text is
-        ' the item just selected.
-        ListBox1.SelectionMode = SelectionMode.One
-
-        For mydim As Integer = 0 To ListBox1.Items.Count - 1 Step 1
-
-            ListBox1.SetSelected(mydim, True)
-
-            ' Runs once, with i equal to mydim. Item i is written back to the slot it was read
-            ' from.
-            For i As Integer = ListBox1.SelectedIndex To ListBox1.SelectedIndex Step 1
-
-                schreiber.BaseStream.Position = 1984756 + (i * 4)
-                ' Text that is not a number in UInteger range throws here, after the file is
-                ' already open.
-                Dim newNumberValue As UInteger = ListBox1.Text
-                schreiber.Write(newNumberValue)
-
+                End If
             Next
-        Next
 
-        schreiber.Close()
+            ' With single selection, each SetSelected replaces the previous one, so ListBox1.Text is
+            ' the item just selected.
+            ListBox1.SelectionMode = SelectionMode.One
+
+            For mydim As Integer = 0 To ListBox1.Items.Count - 1 Step 1
+
+                ListBox1.SetSelected(mydim, True)
+
+                ' Runs once, with i equal to mydim. Item i is written back to the slot it was read
+                ' from.
+                For i As Integer = ListBox1.SelectedIndex To ListBox1.SelectedIndex Step 1
+
+                    schreiber.BaseStream.Position = 1984756 + (i * 4)
+                    ' Text that is not a number in UInteger range throws here, after the file is
+                    ' already open.
+                    Dim newNumberValue As UInteger = ListBox1.Text
+                    schreiber.Write(newNumberValue)
+
+                Next
+            Next
+
+        End Using
 
         Dim rcBuff As Byte() = My.Computer.FileSystem.ReadAllBytes(TextBoxPfad.Text.ToString)
 
