@@ -58,9 +58,7 @@ Public Class FanClub
 
         If dialog.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-            Dim dateiname As String = dialog.FileName
-
-            Me.TextBoxPfad.Text = dateiname
+            Me.TextBoxPfad.Text = dialog.FileName
             Using reader As New IO.BinaryReader(dialog.OpenFile, System.Text.Encoding.Default)
 
                 reader.BaseStream.Position = 20
@@ -99,8 +97,6 @@ Public Class FanClub
     End Sub
 
     Private Sub SaveMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveMLToolStripMenuItem.Click
-
-        Dim x As String = TextBoxPfad.Text
 
         Using schreiber As New IO.BinaryWriter(IO.File.Open(TextBoxPfad.Text, IO.FileMode.Open))
 
@@ -141,7 +137,7 @@ Public Class FanClub
 
         End Using
 
-        Dim rcBuff As Byte() = My.Computer.FileSystem.ReadAllBytes(TextBoxPfad.Text.ToString)
+        Dim rcBuff As Byte() = My.Computer.FileSystem.ReadAllBytes(TextBoxPfad.Text)
 
         Dim crc32checksum As New PesComplete.CRC32
         Dim crc32writeint As Integer = 0
@@ -194,7 +190,7 @@ Public Class FanClub
             offsetSchreib = offsetSchreib + 1
         Loop
 
-        inFile = New IO.FileStream(TextBoxPfad.Text.ToString, IO.FileMode.OpenOrCreate)
+        inFile = New IO.FileStream(TextBoxPfad.Text, IO.FileMode.OpenOrCreate)
         inFile.Write(rcBuff, 0, rcBuff.Length)
         inFile.Close()
 
