@@ -118,12 +118,12 @@ Public Class FanClub
             ' the item just selected.
             ListBox1.SelectionMode = SelectionMode.One
 
-            For mydim As Integer = 0 To ListBox1.Items.Count - 1 Step 1
+            For itemIndex As Integer = 0 To ListBox1.Items.Count - 1 Step 1
 
-                ListBox1.SetSelected(mydim, True)
+                ListBox1.SetSelected(itemIndex, True)
 
-                ' Runs once, with i equal to mydim. Item i is written back to the slot it was read
-                ' from.
+                ' Runs once, with i equal to itemIndex. Item i is written back to the slot it was
+                ' read from.
                 For i As Integer = ListBox1.SelectedIndex To ListBox1.SelectedIndex Step 1
 
                     schreiber.BaseStream.Position = 1984756 + (i * 4)
@@ -147,19 +147,19 @@ Public Class FanClub
         inFile.Write(rcBuff, 384, (rcBuff.Length - 384))
         inFile.Close()
 
-        Dim Jan As Byte() = My.Computer.FileSystem.ReadAllBytes("checksum.tmp")
+        Dim tmpBuff As Byte() = My.Computer.FileSystem.ReadAllBytes("checksum.tmp")
 
         ' The checksum is stored at file bytes 392-395, which lie inside the hashed range (temp
         ' bytes 8-11), so they are zeroed before hashing; otherwise the result would depend on the
         ' old checksum.
-        For anton As Integer = 8 To 11 Step 1
+        For tmpIndex As Integer = 8 To 11 Step 1
 
-            Jan(anton) = 0
+            tmpBuff(tmpIndex) = 0
 
         Next
 
         inFile = New IO.FileStream("checksum.tmp", IO.FileMode.Open)
-        inFile.Write(Jan, 0, Jan.Length)
+        inFile.Write(tmpBuff, 0, tmpBuff.Length)
         inFile.Close()
 
         Dim fs As IO.FileStream = New IO.FileStream("checksum.tmp", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read, 8192)
@@ -168,25 +168,25 @@ Public Class FanClub
         crc32writeint = crc32checksum.GetCrc32(fs)
         fs.Close()
 
-        Dim Val1 As String
-        Val1 = String.Format("{0:X8}", crc32writeint)
+        Dim crcHex As String
+        crcHex = String.Format("{0:X8}", crc32writeint)
 
-        Dim K As String = ""
-        Dim Count As Integer = Len(Val1) - 2
+        Dim hexByte As String = ""
+        Dim Count As Integer = Len(crcHex) - 2
         Dim offsetSchreib As Integer = 392
 
         ' Stores the CRC low byte first: "1A2B3C4D" goes to bytes 392-395 as 4D 3C 2B 1A. Count
         ' runs 6, 4, 2, 0 and stops at -2.
         Do While Count >= -1
 
-            K = ""
+            hexByte = ""
             For i As Integer = Count To Count + 1
-                K = K + Val1(i)
+                hexByte = hexByte + crcHex(i)
             Next
 
             Count = Count - 2
 
-            rcBuff(offsetSchreib) = Val(("&H" & K)) 'Chekcsum write
+            rcBuff(offsetSchreib) = Val(("&H" & hexByte)) 'Checksum write
             offsetSchreib = offsetSchreib + 1
         Loop
 
